@@ -1,0 +1,3 @@
+Public Class Desktop1
+
+End Class

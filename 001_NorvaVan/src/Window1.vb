@@ -1,0 +1,3 @@
+Public Class Window1
+
+End Class

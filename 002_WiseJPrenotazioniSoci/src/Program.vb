@@ -1,0 +1,8 @@
+Module Program
+
+    Sub Main()
+        Wisej.Web.Application.MainPage = New PageLogin
+    End Sub
+
+
+End Module
