@@ -2,15 +2,9 @@
 
 Public Class NorvaVanTests
 
-    ' As a session start: the program's own Main.
-    Private Shared Function Start() As NorvaVan.PageLogin
-        GetType(NorvaVan.PageLogin).Assembly.GetType("NorvaVan.Program").GetMethod("Main").Invoke(Nothing, Nothing)
-        Return Application.MainPage
-    End Function
-
     <Fact>
     Sub StartShowsLoginPageCentredWithFocusOnUser()
-        Dim page = Start()
+        Dim page = Start(Of NorvaVan.PageLogin)()
         Assert.Equal("", page.lblStato.Text)
         Assert.Equal(New Drawing.Point((1285 - 293) \ 2, (547 - 366) \ 2), page.Panel1.Location)
         Assert.Same(page.txtUtente, Control.Focused)
@@ -21,7 +15,7 @@ Public Class NorvaVanTests
     <InlineData("txtPass")>
     <InlineData("cmdLogin")>
     Sub EnterOrClickLogsOnAndShowsDesktop(how As String)
-        Dim page = Start()
+        Dim page = Start(Of NorvaVan.PageLogin)()
         Dim before = Application.Desktop
         Application.Session.IsLoggedOn = False
         Select Case how
