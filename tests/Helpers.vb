@@ -9,6 +9,19 @@ Module Helpers
         Return DirectCast(CObj(Application.MainPage), T)
     End Function
 
+    ' A click on the button, or Enter in the box, that has that name.
+    Sub Press(root As Control, name As String)
+        For Each c In root.Controls
+            If c.Name <> name Then
+                Press(c, name)
+            ElseIf TypeOf c Is Button Then
+                c.PerformClick()
+            Else
+                c.PerformKeyDown(Keys.Enter)
+            End If
+        Next
+    End Sub
+
     ' Runs SQL on the program's database with the values as parameters @p0, @p1, ...
     Function Execute(sql As String, ParamArray values() As Object) As Object
         Using connection = New WiseJPrenotazioniSoci.clsConnessione().proprieta.Connection

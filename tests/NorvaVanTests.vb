@@ -18,11 +18,7 @@ Public Class NorvaVanTests
         Dim page = Start(Of NorvaVan.PageLogin)()
         Dim before = Application.Desktop
         Application.Session.IsLoggedOn = False
-        Select Case how
-            Case "cmdLogin" : page.cmdLogin.PerformClick()
-            Case "txtPass" : page.txtPass.PerformKeyDown(Keys.Enter)
-            Case Else : page.txtUtente.PerformKeyDown(Keys.Enter)
-        End Select
+        Press(page, how)
         Assert.True(Application.Session.IsLoggedOn)
         Dim desktop = Assert.IsType(Of NorvaVan.Desktop1)(Application.Desktop)
         Assert.NotSame(before, desktop)

@@ -31,11 +31,7 @@ Public Class PrenotazioniSociLoginTests
         Dim page = Start(Of PageLogin)()
         page.txtUtente.Text = "prova"
         page.txtPass.Text = typed
-        Select Case how
-            Case "cmdLogin" : page.cmdLogin.PerformClick()
-            Case "txtPass" : page.txtPass.PerformKeyDown(Keys.Enter)
-            Case Else : page.txtUtente.PerformKeyDown(Keys.Enter)
-        End Select
+        Press(page, how)
         Return id
     End Function
 

@@ -13,7 +13,7 @@ Public Class ctAnagrafiacaSoci
         ' Only one sibling should carry Tag "1", marking it as the active panel; the previous one
         ' loses its shadow.
         For Each ctl As Control In Me.Parent.Controls
-            If (ctl.Tag.ToString = "1") Then
+            If ctl.Tag = "1" Then
                 ctl.Tag = ""
                 ctl.Eval("this.getContentElement().setStyles({""box-shadow"": ""none""})")
             End If
