@@ -4,8 +4,9 @@
 set -e
 cd "$(dirname "$0")"
 missing=""
-command -v mono >/dev/null || missing="$missing mono-devel"
-command -v mariadb-admin >/dev/null || missing="$missing mariadb-server"
+for package in mono-devel mariadb-server; do
+    dpkg -s $package >/dev/null 2>&1 || missing="$missing $package"
+done
 if [ -n "$missing" ]; then
     apt-get update -qq </dev/null
     DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $missing </dev/null >/dev/null
