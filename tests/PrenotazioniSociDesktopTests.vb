@@ -6,21 +6,27 @@ Public Class PrenotazioniSociDesktopTests
 
     Private ReadOnly desktop As Desktop1
 
+    Private Shared ReadOnly Members As Object()() = {
+        New Object() {90001, 901, "Rossi Mario", "C1", "Via Roma 1", "00100", "Roma", "RM", #5/1/1970#, 9002, "0123", 5, "Attivo"},
+        New Object() {90002, 901, "Bianchi Anna", DBNull.Value, "Via Po 2", "10100", "Torino", "TO", DBNull.Value, DBNull.Value, DBNull.Value, 2, "Sospeso"},
+        New Object() {90003, 901, "Rossini Luca", "C3", "Via Verdi 3", "20100", "Milano", "MI", DBNull.Value, 9001, DBNull.Value, 1, "Attivo"},
+        New Object() {90004, 902, "Rossi Altro", "C4", "Via X", "00000", "X", "XX", DBNull.Value, 9001, DBNull.Value, 0, "Attivo"}
+    }
+
     Sub New()
-        Execute("INSERT INTO CARICA (CODTAB, DESCRI) VALUES (9001, 'ZZ Tesoriere'), (9002, 'AA Revisore')")
-        Execute("INSERT INTO ANASOCI (IDSOCIO, CODCLIENTE, NOMINATIVO, cag, indirizzo, cap, localita, pr, datanascita, carica, PIVA, totazi, stsoci) VALUES " &
-                "(90001, 901, 'Rossi Mario', 'C1', 'Via Roma 1', '00100', 'Roma', 'RM', '1970-05-01', 9002, '0123', 5, 'Attivo'), " &
-                "(90002, 901, 'Bianchi Anna', NULL, 'Via Po 2', '10100', 'Torino', 'TO', NULL, NULL, NULL, 2, 'Sospeso'), " &
-                "(90003, 901, 'Rossini Luca', 'C3', 'Via Verdi 3', '20100', 'Milano', 'MI', NULL, 9001, NULL, 1, 'Attivo'), " &
-                "(90004, 902, 'Rossi Altro', 'C4', 'Via X', '00000', 'X', 'XX', NULL, 9001, NULL, 0, 'Attivo')")
+        Execute("INSERT INTO CARICA (CODTAB, DESCRI) VALUES (@p0, @p1), (@p2, @p3)", 9001, "ZZ Tesoriere", 9002, "AA Revisore")
+        For Each member In Members
+            Execute("INSERT INTO ANASOCI (IDSOCIO, CODCLIENTE, NOMINATIVO, cag, indirizzo, cap, localita, pr, datanascita, carica, PIVA, totazi, stsoci) " &
+                    "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12)", member)
+        Next
         LoginInfo.CodCliente = 901
         desktop = New Desktop1
         Application.Desktop = desktop
     End Sub
 
     Sub Dispose() Implements IDisposable.Dispose
-        Execute("DELETE FROM ANASOCI WHERE IDSOCIO BETWEEN 90001 AND 90004")
-        Execute("DELETE FROM CARICA WHERE CODTAB IN (9001, 9002)")
+        Execute("DELETE FROM ANASOCI WHERE IDSOCIO BETWEEN @p0 AND @p1", 90001, 90004)
+        Execute("DELETE FROM CARICA WHERE CODTAB IN (@p0, @p1)", 9001, 9002)
     End Sub
 
     Private Function OpenSoci() As ctAnagrafiacaSoci
