@@ -4,7 +4,6 @@ Public Class Recordset
 
     Private adapter As DbDataAdapter
     Private table As DataTable
-    Private position As Integer
 
     ' Reads the rows of the query; the current row is the first.
     Public Sub Open(sql As String, connection As DbConnection)
@@ -16,7 +15,6 @@ Public Class Recordset
         builder.DataAdapter = adapter
         table = New DataTable
         adapter.Fill(table)
-        position = 0
     End Sub
 
     Public ReadOnly Property RecordCount As Integer
@@ -25,9 +23,10 @@ Public Class Recordset
         End Get
     End Property
 
+    ' The fields of the current row, the first: nothing here moves it.
     Public ReadOnly Property Fields(name As String) As Field
         Get
-            Return New Field(table.Rows(position), name)
+            Return New Field(table.Rows(0), name)
         End Get
     End Property
 

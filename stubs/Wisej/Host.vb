@@ -66,7 +66,7 @@ Module Host
     ' NAME#N takes the N-th of that name.
     Private Function Find(name As String) As Object
         Dim parts = name.Split("#"c)
-        Dim found = Screen().Where(Function(s) s.Item1.Name = parts(0)).Select(Function(s) s.Item1)
+        Dim found = Screen().Where(Function(s) s.Item1.Name = parts(0)).Select(Function(s) s.Item1).ToList()
         If Not found.Any() Then Throw New ArgumentException("no control named " & name)
         Return found(If(parts.Length > 1, CInt(parts(1)) - 1, 0))
     End Function
