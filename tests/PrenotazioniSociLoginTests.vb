@@ -25,11 +25,11 @@ Public Class PrenotazioniSociLoginTests
         Assert.NotEqual("", Module1.dbUtente & Module1.dbPass)
     End Sub
 
-    ' Logs in through the page as a user would; returns the new user's id.
-    Private Shared Function LogIn(password As String, typed As String, Optional how As String = "cmdLogin") As Integer
-        Dim id As Integer = Execute("INSERT INTO UTENTI (UTENTE, PASS, descrizione, codcliente) VALUES (@p0, @p1, 'Prova', 77); SELECT LAST_INSERT_ID()", "prova", password)
+    ' Logs in through the page as a user would; returns the new user's id, stored with the password's hash.
+    Private Shared Function LogIn(password As String, typed As String, Optional how As String = "cmdLogin", Optional user As String = "prova") As Integer
+        Dim id As Integer = Execute("INSERT INTO UTENTI (UTENTE, PASS, descrizione, codcliente) VALUES (@p0, @p1, 'Prova', 77); SELECT LAST_INSERT_ID()", user, password.ToPasswordHash("sale-di-prova"))
         Dim page = Start(Of PageLogin)()
-        page.txtUtente.Text = "prova"
+        page.txtUtente.Text = user
         page.txtPass.Text = typed
         Press(page, how)
         Return id
@@ -65,8 +65,15 @@ Public Class PrenotazioniSociLoginTests
     End Sub
 
     <Fact>
-    Sub QuoteAndBackslashInPasswordAreEscaped()
-        Dim id = LogIn("l'a\b", "l'a\b", "txtUtente")
+    Sub DemoPasswordIsStoredHashed()
+        Dim demo As String = Execute("SELECT PASS FROM UTENTI WHERE UTENTE = 'demo'")
+        Assert.NotEqual("demo", demo)
+        Assert.Equal("demo".ToPasswordHash(demo), demo)
+    End Sub
+
+    <Fact>
+    Sub QuoteAndBackslashInUserAreEscaped()
+        Dim id = LogIn("segreta", "segreta", "txtUtente", "l'a\b")
         Try
             Assert.True(LoginInfo.IsLoggedOn)
             Assert.Equal(id, LoginInfo.Codutente)

@@ -25,4 +25,16 @@ Module Estensioni
         Return d.ToString("yyyy-MM-dd")
     End Function
 
+    ''' <summary>
+    ''' Hash PBKDF2 (HMAC-SHA256) della password, nella forma "sale:hash" in cui UTENTI.PASS la conserva
+    ''' </summary>
+    ''' <param name="sale">Il sale, oppure un valore di UTENTI.PASS, di cui vale come sale la parte prima dei due punti</param>
+    <System.Runtime.CompilerServices.Extension()>
+    Public Function ToPasswordHash(ByVal password As String, ByVal sale As String) As String
+        sale = Split(sale, ":")(0)
+        Using kdf As New Security.Cryptography.Rfc2898DeriveBytes(password, Text.Encoding.UTF8.GetBytes(sale), 100000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return sale & ":" & Convert.ToBase64String(kdf.GetBytes(32))
+        End Using
+    End Function
+
 End Module

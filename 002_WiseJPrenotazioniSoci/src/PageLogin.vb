@@ -23,8 +23,8 @@ Public Class PageLogin
     Sub Login()
         Dim mydb As New clsConnessione
         Dim tabella As New NetDb.Recordset
-        tabella.Open("SELECT * FROM UTENTI WHERE UTENTE='" & txtUtente.Text.toStringQuery & "' AND PASS='" & txtPass.Text.toStringQuery & "'", mydb.proprieta.Connection)
-        If tabella.RecordCount = 1 Then
+        tabella.Open("SELECT * FROM UTENTI WHERE UTENTE='" & txtUtente.Text.toStringQuery & "'", mydb.proprieta.Connection)
+        If tabella.RecordCount = 1 AndAlso txtPass.Text.ToPasswordHash(tabella.Fields("PASS").Value) = tabella.Fields("PASS").Value Then
             tabella.Fields("accesso").Value = Now
             tabella.Update()
             LoginInfo.Codutente = tabella.Fields("id").Value

@@ -1,8 +1,9 @@
--- Tables of WiseJPrenotazioniSoci, with the demo user.
+-- Tables of WiseJPrenotazioniSoci, with the demo user. PASS holds "salt:hash", the PBKDF2 hash
+-- that Estensioni.ToPasswordHash makes of the password.
 CREATE TABLE IF NOT EXISTS UTENTI (
     id INT AUTO_INCREMENT PRIMARY KEY,
     UTENTE VARCHAR(50) NOT NULL,
-    PASS VARCHAR(50) NOT NULL,
+    PASS VARCHAR(100) NOT NULL,
     descrizione VARCHAR(100) NOT NULL,
     codcliente INT NOT NULL,
     accesso DATETIME NULL
@@ -29,4 +30,7 @@ CREATE TABLE IF NOT EXISTS CARICA (
     DESCRI VARCHAR(50) NOT NULL
 );
 
-INSERT IGNORE INTO UTENTI (id, UTENTE, PASS, descrizione, codcliente) VALUES (1, 'demo', 'demo', 'Utente demo', 1);
+-- A database made while passwords were kept as plain text gets the wider column and the demo hash.
+ALTER TABLE UTENTI MODIFY PASS VARCHAR(100) NOT NULL;
+INSERT INTO UTENTI (id, UTENTE, PASS, descrizione, codcliente) VALUES (1, 'demo', 'Scsxvpy5gghDzMa3m5ilSQ==:kHWEo9g9pPgghr+IQEmyiIKvEgc9rCZMlXujbpxq5oo=', 'Utente demo', 1)
+    ON DUPLICATE KEY UPDATE PASS = VALUES(PASS);
