@@ -20,13 +20,13 @@ Public Class PageLogin
 
     Private Sub txtUtente_KeyDown(sender As Object, e As KeyEventArgs) Handles txtUtente.KeyDown
 
-        If e.KeyCode = 13 Then Login()
+        If e.KeyCode = Keys.Enter Then Login()
 
     End Sub
 
     Private Sub txtPass_KeyDown(sender As Object, e As KeyEventArgs) Handles txtPass.KeyDown
 
-        If e.KeyCode = 13 Then Login()
+        If e.KeyCode = Keys.Enter Then Login()
 
     End Sub
 

@@ -39,8 +39,8 @@ Public Class ctAnagrafiacaSoci
     Sub AllControls(ByRef ctl As Control)  'Add MouseDown handler to the control and to its nested controls.
         AddHandler ctl.MouseDown, New MouseEventHandler(AddressOf MouseDown2)
         For Each Ctls As Control In ctl.Controls
-            AddHandler (DirectCast(Ctls, Control)).MouseDown, New MouseEventHandler(AddressOf MouseDown2)
-            If DirectCast(Ctls, Control).HasChildren = True Then
+            AddHandler Ctls.MouseDown, New MouseEventHandler(AddressOf MouseDown2)
+            If Ctls.HasChildren = True Then
                 Call AllControls(Ctls)
             End If
         Next Ctls
@@ -73,14 +73,14 @@ Public Class ctAnagrafiacaSoci
     End Sub
 
     Private Sub txtRicerca_KeyDown(sender As Object, e As KeyEventArgs) Handles txtRicerca.KeyDown
-        ' Key code 13 is Enter; the filter runs only on Enter.
-        If e.KeyCode = 13 Then
+        ' The filter runs only on Enter.
+        If e.KeyCode = Keys.Enter Then
             ' Numeric text matches the ID exactly. Any other text, empty included, matches part of
             ' the name, so empty text shows every row.
             If IsNumeric(txtRicerca.Text) Then
-                CType(Dg1.DataSource, Object).defaultview.rowfilter = "IDSOCIO = " & txtRicerca.Text
+                Dg1.DataSource.defaultview.rowfilter = "IDSOCIO = " & txtRicerca.Text
             Else
-                CType(Dg1.DataSource, Object).defaultview.rowfilter = ("NOMINATIVO like '%" & txtRicerca.Text.toStringQuery & "%'")
+                Dg1.DataSource.defaultview.rowfilter = ("NOMINATIVO like '%" & txtRicerca.Text.toStringQuery & "%'")
             End If
         End If
     End Sub
